@@ -1,6 +1,6 @@
 ''' <summary>
-''' The live readout, the averages and Save 1 to Save 4, on sentences sent by the GPS receiver
-''' stand-in as COM9, the port that the form opens at start.
+''' The live readout, the averages, Save 1 to Save 4 and Map Location, on sentences sent by the
+''' GPS receiver stand-in as COM9, the port that the form opens at start.
 ''' </summary>
 Public Class ReceiverTests
     Implements IDisposable
@@ -93,6 +93,25 @@ Public Class ReceiverTests
             Next
             f.btnCalculate.PerformClick()
             CalculateTests.CheckSides(f)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The map image service stand-in is the http proxy.
+    ''' </summary>
+    <Fact>
+    Public Sub MapLocationShowsTheImageAtTheSignedPosition()
+        StartReceiver(9, "$GPGGA,010203,3351.408,S,15112.918,E,1,07,1.1,39.0,M,21.0,M,,*6F")
+        Using f As New FrmStart()
+            f.Show()
+            f.btnUpdate.PerformClick()
+            Assert.True(WaitFor(Function() f.btnMapit.Enabled))
+            f.btnMapit.PerformClick()
+            Using mMap As frmMap = Application.OpenForms.OfType(Of frmMap)().Single()
+                Assert.Contains("center=-33.8568,151.2153", mMap.picMap.ImageLocation)
+                ' The stand-in draws the size asked for; the error image is small.
+                Assert.True(WaitFor(Function() mMap.picMap.Image IsNot Nothing AndAlso mMap.picMap.Image.Size = mMap.picMap.Size))
+            End Using
         End Using
     End Sub
 
