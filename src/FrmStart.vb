@@ -31,7 +31,7 @@ Public Class FrmStart
             ACount(AType) = 0
             AOutRange(AType) = 0
             ATotal(AType) = 0
-        ElseIf NextValue < (AAveraged(AType) * 0.95) Or NextValue > (AAveraged(AType) * 1.05) Then
+        ElseIf Math.Abs(NextValue - AAveraged(AType)) > Math.Abs(AAveraged(AType) * 0.05) Then
             AOutRange(AType) = AOutRange(AType) + 1
             ' Three out-of-band values in a row restart the average from the latest value. An
             ' in-band value clears the streak.
@@ -90,7 +90,7 @@ Public Class FrmStart
             If mArray.Length > 1 Then
                 Dim xx As String()
                 Try
-                    For x = 0 To mArray.Length
+                    For x = 0 To mArray.Length - 1
                         Dim ss As String = mArray(x)
                         xx = ss.Split(",")
                         ' GPGGA fields: 1 time, 2 latitude ddmm.mmmm, 3 N/S, 4 longitude
@@ -105,16 +105,17 @@ Public Class FrmStart
                                 Dim v As Double = (n - (100 * u)) / 60
                                 Dim w As Double = u + v
                                 ' The hemisphere letter is prefixed only to the displayed text,
-                                ' for example "N48.1173". The average gets the unsigned value.
+                                ' for example "N48.1173". The average gets the signed value, S and
+                                ' W negative.
                                 Latitude = xx(3).ToString + w.ToString(".######")
-                                RunningAve(AveType.latitude, w)
+                                RunningAve(AveType.latitude, If(xx(3) = "S", -w, w))
 
                                 Dim m As Double = Convert.ToDouble(xx(4))
                                 Dim i As Integer = Int(m / 100)
                                 Dim j As Double = (m - (100 * i)) / 60
                                 Dim k As Double = i + j
                                 Longitude = xx(5).ToString + k.ToString(".######")
-                                RunningAve(AveType.longitude, k)
+                                RunningAve(AveType.longitude, If(xx(5) = "W", -k, k))
 
                                 txtStatus.Text = "OK"
                                 ' A nonzero length counts as True, so an empty time field keeps
@@ -167,13 +168,14 @@ Public Class FrmStart
 
     Private Sub btnLook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLook.Click
         Dim iCnt As Integer
-        ' Each pass closes the previous port first. The port left open is the highest-numbered one
-        ' from COM1 to COM20 that opened.
+        ' Each pass closes the previous port first. The port left open is the first one from COM1
+        ' to COM20 that opens.
         For iCnt = 1 To 20
             Try
                 SerialPort1.Close()
                 SerialPort1.PortName = "COM" & iCnt
                 SerialPort1.Open()
+                Exit For
             Catch ex As Exception
             End Try
         Next

@@ -70,6 +70,38 @@ Public Class ReceiverTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' South, west and below sea level average as negative values, each counted once it is in
+    ''' the 5% band.
+    ''' </summary>
+    <Fact>
+    Public Sub AveragesAreSignedBySouthAndWest()
+        StartReceiver(9, "$GPGGA,010203,3351.408,S,15112.918,W,1,07,1.1,-3.048,M,21.0,M,,*00")
+        Using f As New FrmStart()
+            f.Show()
+            f.btnUpdate.PerformClick()
+            Assert.True(WaitFor(Function() f.txtAltSamp.Text = "1"))
+            Assert.Equal({"-33.8568", "1", "-151.2153", "1", "-10"}, _
+                         {f.txtLatAve.Text, f.txtLatSamp.Text, f.txtLongAve.Text, f.txtLonSamp.Text, f.txtAltFtAve.Text})
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Look for COM Port scans COM1 to COM20 and keeps the first that opens, here COM9. The form
+    ''' disables the button, so the test enables it.
+    ''' </summary>
+    <Fact>
+    Public Sub LookKeepsTheFirstPortThatOpens()
+        StartReceiver(9, Munich)
+        Using f As New FrmStart()
+            f.Show()
+            f.btnLook.Enabled = True
+            f.btnLook.PerformClick()
+            Assert.True(f.SerialPort1.IsOpen)
+            Assert.Equal("COM9", f.SerialPort1.PortName)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub SaveCopiesTheAveragesIntoEachCorner()
         ' The fixes of CalculateTests.Corners; 30.48 m is 100 ft.
