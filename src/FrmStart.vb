@@ -236,7 +236,6 @@ Public Class FrmStart
         ' Point 4, NE distance and bearing
         Dim valLat(4) As Double
         Dim valLon(4) As Double
-        Dim EquatRadius As Double = 20925681
         Try
             ' Degrees to radians. Text that is not numeric throws here and aborts before any
             ' output field changes.
@@ -283,7 +282,7 @@ Public Class FrmStart
     ''' the result is in feet. Example: 0.0001 rad of latitude gives about 2,090 ft.
     ''' </summary>
     Public Function CalDistance(ByVal Lat1 As Double, ByVal Lon1 As Double, ByVal Lat2 As Double, ByVal Lon2 As Double) As Double
-        Dim EquatRadius As Double = 20902231
+        Dim EarthRadius As Double = 20902231
         Dim a As Double
         Dim c As Double
         Dim latBetween As Double
@@ -294,7 +293,7 @@ Public Class FrmStart
         a = Math.Sin(latBetween / 2) * Math.Sin(latBetween / 2) + Math.Cos(Lat1) * Math.Cos(Lat2) * Math.Sin(lonBetween / 2) * Math.Sin(lonBetween / 2)
         c = 2 * Math.Atan2(Math.Sqrt(a), Math.Sqrt(1 - a))
 
-        Return (EquatRadius * c)
+        Return (EarthRadius * c)
     End Function
 
     ''' <summary>
