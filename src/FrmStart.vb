@@ -80,25 +80,24 @@ Public Class FrmStart
 
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         If SerialPort1.IsOpen Then
-            Dim mString As String
+            Dim mReceived As String
             ' ReadExisting drains everything buffered since the last tick, and "$" starts each
             ' sentence. A sentence cut off at the buffer end arrives split across two ticks.
-            mString = SerialPort1.ReadExisting
-            Dim mArray() As String
-            mArray = mString.Split("$")
+            mReceived = SerialPort1.ReadExisting
+            Dim mSentences() As String
+            mSentences = mReceived.Split("$")
             Dim x As Integer = 0
-            If mArray.Length > 1 Then
-                Dim xx As String()
+            If mSentences.Length > 1 Then
+                Dim mFields As String()
                 Try
-                    For x = 0 To mArray.Length - 1
-                        Dim ss As String = mArray(x)
-                        xx = ss.Split(",")
+                    For x = 0 To mSentences.Length - 1
+                        mFields = mSentences(x).Split(",")
                         ' GPGGA fields: 1 time, 2 latitude ddmm.mmmm, 3 N/S, 4 longitude
                         ' dddmm.mmmm, 5 E/W, 6 fix quality, 7 satellites, 8 HDOP, 9 altitude, 10
                         ' altitude unit.
-                        If xx(0) = "GPGGA" Then
+                        If mFields(0) = "GPGGA" Then
                             Try
-                                Dim n As Double = Convert.ToDouble(xx(2))
+                                Dim n As Double = Convert.ToDouble(mFields(2))
                                 ' Converts degrees-and-minutes to decimal degrees. Example:
                                 ' 4807.038 gives 48 + 7.038/60 = 48.1173.
                                 Dim u As Integer = Int(n / 100)
@@ -107,31 +106,31 @@ Public Class FrmStart
                                 ' The hemisphere letter is prefixed only to the displayed text,
                                 ' for example "N48.1173". The average gets the signed value, S and
                                 ' W negative.
-                                Latitude = xx(3).ToString + w.ToString(".######")
-                                RunningAve(AveType.latitude, If(xx(3) = "S", -w, w))
+                                Latitude = mFields(3) + w.ToString(".######")
+                                RunningAve(AveType.latitude, If(mFields(3) = "S", -w, w))
 
-                                Dim m As Double = Convert.ToDouble(xx(4))
+                                Dim m As Double = Convert.ToDouble(mFields(4))
                                 Dim i As Integer = Int(m / 100)
                                 Dim j As Double = (m - (100 * i)) / 60
                                 Dim k As Double = i + j
-                                Longitude = xx(5).ToString + k.ToString(".######")
-                                RunningAve(AveType.longitude, If(xx(5) = "W", -k, k))
+                                Longitude = mFields(5) + k.ToString(".######")
+                                RunningAve(AveType.longitude, If(mFields(5) = "W", -k, k))
 
                                 txtStatus.Text = "OK"
                                 ' A nonzero length counts as True, so an empty time field keeps
                                 ' the last shown time.
-                                If xx(1).Length Then
-                                    txtTime.Text = xx(1)
+                                If mFields(1).Length Then
+                                    txtTime.Text = mFields(1)
                                 End If
-                                txtQuality.Text = xx(6)
-                                txtSatellites.Text = xx(7)
-                                txtHDOP.Text = xx(8)
-                                txtAltitude.Text = xx(9)
+                                txtQuality.Text = mFields(6)
+                                txtSatellites.Text = mFields(7)
+                                txtHDOP.Text = mFields(8)
+                                txtAltitude.Text = mFields(9)
                                 ' Converts meters to feet (3.28084 ft per m), so the altitude
                                 ' average is kept in feet.
-                                RunningAve(AveType.altitude, Convert.ToDouble(xx(9)) * 3.28084)
-                                txtAltUOM.Text = xx(10)
-                                txtAltFt.Text = (Convert.ToDouble(xx(9)) * 3.28084).ToString("0.###")
+                                RunningAve(AveType.altitude, Convert.ToDouble(mFields(9)) * 3.28084)
+                                txtAltUOM.Text = mFields(10)
+                                txtAltFt.Text = (Convert.ToDouble(mFields(9)) * 3.28084).ToString("0.###")
                                 txtLat.Text = Latitude
                                 txtLong.Text = Longitude
                                 btnMapit.Enabled = True
