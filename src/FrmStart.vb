@@ -97,24 +97,24 @@ Public Class FrmStart
                         ' altitude unit.
                         If mFields(0) = "GPGGA" Then
                             Try
-                                Dim n As Double = Convert.ToDouble(mFields(2))
+                                Dim mLatDegMin As Double = Convert.ToDouble(mFields(2))
                                 ' Converts degrees-and-minutes to decimal degrees. Example:
                                 ' 4807.038 gives 48 + 7.038/60 = 48.1173.
-                                Dim u As Integer = Int(n / 100)
-                                Dim v As Double = (n - (100 * u)) / 60
-                                Dim w As Double = u + v
+                                Dim mLatWhole As Integer = Int(mLatDegMin / 100)
+                                Dim mLatFraction As Double = (mLatDegMin - (100 * mLatWhole)) / 60
+                                Dim mLatDecimal As Double = mLatWhole + mLatFraction
                                 ' The hemisphere letter is prefixed only to the displayed text,
                                 ' for example "N48.1173". The average gets the signed value, S and
                                 ' W negative.
-                                Latitude = mFields(3) + w.ToString(".######")
-                                RunningAve(AveType.latitude, If(mFields(3) = "S", -w, w))
+                                Latitude = mFields(3) + mLatDecimal.ToString(".######")
+                                RunningAve(AveType.latitude, If(mFields(3) = "S", -mLatDecimal, mLatDecimal))
 
-                                Dim m As Double = Convert.ToDouble(mFields(4))
-                                Dim i As Integer = Int(m / 100)
-                                Dim j As Double = (m - (100 * i)) / 60
-                                Dim k As Double = i + j
-                                Longitude = mFields(5) + k.ToString(".######")
-                                RunningAve(AveType.longitude, If(mFields(5) = "W", -k, k))
+                                Dim mLonDegMin As Double = Convert.ToDouble(mFields(4))
+                                Dim mLonWhole As Integer = Int(mLonDegMin / 100)
+                                Dim mLonFraction As Double = (mLonDegMin - (100 * mLonWhole)) / 60
+                                Dim mLonDecimal As Double = mLonWhole + mLonFraction
+                                Longitude = mFields(5) + mLonDecimal.ToString(".######")
+                                RunningAve(AveType.longitude, If(mFields(5) = "W", -mLonDecimal, mLonDecimal))
 
                                 txtStatus.Text = "OK"
                                 ' A nonzero length counts as True, so an empty time field keeps
